@@ -6,12 +6,15 @@ Module ModuleDB
     ''' </summary>
     Public ConnString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Datenbank.mdb;"
     ''' <summary>
-    ''' Returns False on any failure, and the exception is discarded.
+    ''' Returns False on any failure, and the exception is discarded. Werte fill the ? placeholders in order.
     ''' </summary>
-    Public Function Execute_SQL(ByVal strSQL As String) As Boolean
+    Public Function Execute_SQL(ByVal strSQL As String, ByVal ParamArray Werte() As Object) As Boolean
         Try
             Dim objConnection As New OleDbConnection(ConnString)
             Dim cmd As New OleDbCommand(strSQL, objConnection)
+            For Each Wert As Object In Werte
+                cmd.Parameters.AddWithValue("?", Wert)
+            Next
             objConnection.Open()
             cmd.ExecuteNonQuery()
             objConnection.Close()
@@ -24,11 +27,14 @@ Module ModuleDB
     ''' Returns the first column of the first row, or 0 on error, so a stored 0 and a failed query
     ''' look the same.
     ''' </summary>
-    Public Function Get_SQL_Value(ByVal strSQL As String)
+    Public Function Get_SQL_Value(ByVal strSQL As String, ByVal ParamArray Werte() As Object)
         Try
             Dim objConnection As New OleDbConnection(ConnString)
             Dim retval As Object
             Dim cmd As New OleDbCommand(strSQL, objConnection)
+            For Each Wert As Object In Werte
+                cmd.Parameters.AddWithValue("?", Wert)
+            Next
             objConnection.Open()
             retval = cmd.ExecuteScalar()
             objConnection.Close()

@@ -51,7 +51,7 @@ Partial Public Class frmMain
         lblColorVolt.BackColor = System.Drawing.Color.FromArgb(CInt(GetSetting(Application.ProductName, "COLOR", "ColorU", "-16711681")))
         lblColorDischarge.BackColor = System.Drawing.Color.FromArgb(CInt(GetSetting(Application.ProductName, "COLOR", "ColorDis", "-65281")))
         lblColorCharge.BackColor = System.Drawing.Color.FromArgb(CInt(GetSetting(Application.ProductName, "COLOR", "ColorCharge", "-8323328")))
-        lblColFont.ForeColor = System.Drawing.Color.FromArgb(CInt(GetSetting(Application.ProductName, "COLOR", "ColorCharge", "-4144960")))
+        lblColFont.ForeColor = System.Drawing.Color.FromArgb(CInt(GetSetting(Application.ProductName, "COLOR", "ColorFont", "-4144960")))
         panBG.BackColor = System.Drawing.Color.FromArgb(CInt(GetSetting(Application.ProductName, "COLOR", "ColorBG", "-12582784")))
         lblColGrid.ForeColor = System.Drawing.Color.FromArgb(CInt(GetSetting(Application.ProductName, "COLOR", "ColorGrid", "-16753479")))
         Load_MainInfos_PC()

@@ -8,6 +8,15 @@ Partial Public Class frmMain
     'Definition of external API call to fill uninitalized SystemPowerState structure:
     Private Declare Function GetSystemPowerStatus Lib "kernel32" (ByRef lpSystemPowerStatus As SYSTEM_POWER_STATUS) As Int32
 
+    Private Structure SYSTEM_POWER_STATUS
+        Dim ACLineStatus As Byte
+        Dim BatteryFlag As Byte
+        Dim BatteryLifePercent As Byte
+        Dim Reserved1 As Byte
+        Dim BatteryLifeTime As Int32
+        Dim BatteryFullLifeTime As Int32
+    End Structure
+
 #Region "Variables"
     Dim DBid As Int64 = 0
     Dim blnEXIT As Boolean = False

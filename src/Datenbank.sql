@@ -1,0 +1,17 @@
+CREATE TABLE TabelleZyklen (
+    id INTEGER PRIMARY KEY AUTOINCREMENT,
+    Datum TEXT,
+    Modus TEXT,
+    StartFuell INTEGER DEFAULT 0,
+    BattID TEXT,
+    mAh DOUBLE DEFAULT 0,
+    Wh DOUBLE DEFAULT 0,
+    Sek INTEGER DEFAULT 0,
+    BattFuell INTEGER DEFAULT 0,
+    Kosten DOUBLE DEFAULT 0
+);
+CREATE TABLE TabelleCYCLE (
+    Zyklus INTEGER DEFAULT 0,
+    VollZyklus INTEGER DEFAULT 0
+);
+INSERT INTO TabelleCYCLE (Zyklus, VollZyklus) VALUES (0, 0);
