@@ -153,6 +153,7 @@ Namespace C1.Win.C1Chart
             z.Title.Text = a.Text
             z.Title.FontSpec.FontColor = a.ForeColor
             z.Scale.FontSpec.FontColor = a.ForeColor
+            z.Scale.MagAuto = False
             z.Color = a.ForeColor
             z.Scale.MinAuto = a.AutoMin
             z.Scale.MaxAuto = a.AutoMax
