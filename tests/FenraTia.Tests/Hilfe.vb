@@ -9,7 +9,7 @@ Public MustInherit Class ProgrammTest
 
     Protected ReadOnly Ordner As String = Path.Combine(Path.GetTempPath(), "fenratia-" & Guid.NewGuid().ToString("N"))
     Protected ReadOnly Ini As String = Path.Combine(Ordner, "wmi.ini")
-    Private ReadOnly Fenster As New List(Of Form)
+    Protected ReadOnly Fenster As New List(Of Form)
 
     Protected Sub New()
         Directory.CreateDirectory(Ordner)
@@ -68,7 +68,7 @@ Public MustInherit Class ProgrammTest
     Protected Shared Sub Beantworte(ByVal Antwort As Action(Of Form))
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
-                               Dim Dialog As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(d) d.Modal AndAlso d.DialogResult = DialogResult.None)
+                               Dim Dialog As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(d) d.Modal AndAlso d.Visible)
                                If Dialog Is Nothing Then Exit Sub
                                t.Dispose()
                                Antwort(Dialog)
@@ -95,9 +95,15 @@ Public MustInherit Class ProgrammTest
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).Concat(Fenster).ToList()
+        For Each f As frmMain In Fenster
+            f.NotifyIcon1.Visible = False
+        Next
+        For Each f As Form In Fenster.Concat(Application.OpenForms.OfType(Of Form5)).Concat(Application.OpenForms.OfType(Of Form3)).ToList()
             f.Dispose()
         Next
+        ' Finalizers of what the program left undisposed run now, while the display is still open.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
         DeleteAllSettings()
         Directory.Delete(Ordner, True)
         If Directory.Exists(Path.Combine(Application.StartupPath, "Charts")) Then Directory.Delete(Path.Combine(Application.StartupPath, "Charts"), True)
