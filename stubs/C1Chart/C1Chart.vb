@@ -217,7 +217,7 @@ Namespace C1.Win.C1Chart
             Me.chart = chart
         End Sub
 
-        Public Sub RemoveAll()
+        Public Overloads Sub RemoveAll()
             Clear()
             chart.Invalidate()
         End Sub
