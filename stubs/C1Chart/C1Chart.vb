@@ -165,12 +165,7 @@ Namespace C1.Win.C1Chart
             SetGrid(z.MinorGrid, a.GridMinor)
         End Sub
 
-        Private Shared Sub SetGrid(ByVal z As ZedGraph.MajorGrid, ByVal g As ChartGridStyle)
-            z.IsVisible = g.Visible
-            z.Color = g.Color
-            z.DashOff = If(g.Pattern = LinePatternEnum.Dash, 4, 0)
-        End Sub
-
+        ''' <summary>Serves both grids: ZedGraph's MajorGrid derives from MinorGrid.</summary>
         Private Shared Sub SetGrid(ByVal z As ZedGraph.MinorGrid, ByVal g As ChartGridStyle)
             z.IsVisible = g.Visible
             z.Color = g.Color
