@@ -133,8 +133,8 @@ Partial Public Class frmMain
         Label38.Text = FormatTwo(mAh / 1000)
         Label36.Text = FormatOne(Wh)
         If Anzahl > 0 Then
-            Label31.Text = FormatOne(mAh / Anzahl) & " mAh"
-            Label30.Text = FormatOne(Wh / Anzahl) & " Wh"
+            Label31.Text = FormatOne(Wh / Anzahl) & " Wh"
+            Label30.Text = FormatOne(mAh / Anzahl) & " mAh"
             Label34.Text = FormatOne(Wh / (mAh / 1000)) & " V"
             Label66.Text = FormatTwo(mAh / 1000 / (Sek / 3600)) & " A"
         End If
