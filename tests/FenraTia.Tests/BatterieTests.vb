@@ -53,9 +53,11 @@ Public Class BatterieTests
         Assert.Equal("  |  Ladestrom:", f.lblModus.Text)
         Assert.Equal(FormatOne(22.84) & " Watt", f.lblLeistung.Text)
         Assert.Equal(FormatOne(2) & " A", f.lblStrom.Text)
-        ' At 100 % on mains the battery counts as full.
+        ' At 100 % on mains the battery counts as full, from the first tick on: Load reads the
+        ' power status before the level.
         Setze("Win32_Battery", "EstimatedChargeRemaining", "100")
         f = Starte()
+        Tick(f)
         Assert.Equal("Netzbetrieb", f.lblBatterystatus.Text)
         Assert.Equal("Aufgeladen zu:", f.Label11.Text)
     End Sub

@@ -51,6 +51,8 @@ Public Class ZyklusTests
         Execute_SQL("INSERT INTO TabelleZyklen (Modus, mAh) VALUES ('B', 0), ('N', 5)")
         SaveSetting(Application.ProductName, "INSTALL", "BATTFUELL", "20")
         Setze("Win32_Battery", "EstimatedChargeRemaining", "95")
+        ' From the second start on, Load minimises the window.
+        SaveSetting(Application.ProductName, "INSTALL", "WindowState", "1")
         Starte()
         Assert.Equal(2L, Get_SQL_Value("SELECT COUNT(*) FROM TabelleZyklen"))
         Assert.Equal(1L, Get_SQL_Value("SELECT Zyklus FROM TabelleCYCLE"))
