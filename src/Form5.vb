@@ -39,6 +39,7 @@ Public Class Form5
             ' AllowUserToAddRows is off, so RowCount is exactly the number of fetched rows.
             ToolStripLabel1.Text = "Datensätze: " & DataGridView1.RowCount
         Catch ex As Exception
+            oleConnektion.Close()
             Me.Cursor = Cursors.Default
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Fehler")
         End Try
@@ -131,6 +132,7 @@ Public Class Form5
             Case 0
                 DataGridView1.DataSource = Nothing
                 DataGridView1.Rows.Clear()
+                ToolStripLabel1.Text = "Datensätze: 0"
                 Exit Sub
             Case 1
                 ' mAh > 0 drops cycles with no recorded charge, and the highest id comes first.

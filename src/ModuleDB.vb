@@ -10,15 +10,16 @@ Module ModuleDB
     ''' </summary>
     Public Function Execute_SQL(ByVal strSQL As String, ByVal ParamArray Werte() As Object) As Boolean
         Try
-            Dim objConnection As New OleDbConnection(ConnString)
-            Dim cmd As New OleDbCommand(strSQL, objConnection)
-            For Each Wert As Object In Werte
-                cmd.Parameters.AddWithValue("?", Wert)
-            Next
-            objConnection.Open()
-            cmd.ExecuteNonQuery()
-            objConnection.Close()
-            Return True
+            Using objConnection As New OleDbConnection(ConnString)
+                Dim cmd As New OleDbCommand(strSQL, objConnection)
+                For Each Wert As Object In Werte
+                    cmd.Parameters.AddWithValue("?", Wert)
+                Next
+                objConnection.Open()
+                cmd.ExecuteNonQuery()
+                objConnection.Close()
+                Return True
+            End Using
         Catch ex As Exception
             Return False
         End Try
@@ -29,16 +30,17 @@ Module ModuleDB
     ''' </summary>
     Public Function Get_SQL_Value(ByVal strSQL As String, ByVal ParamArray Werte() As Object)
         Try
-            Dim objConnection As New OleDbConnection(ConnString)
-            Dim retval As Object
-            Dim cmd As New OleDbCommand(strSQL, objConnection)
-            For Each Wert As Object In Werte
-                cmd.Parameters.AddWithValue("?", Wert)
-            Next
-            objConnection.Open()
-            retval = cmd.ExecuteScalar()
-            objConnection.Close()
-            Return retval
+            Using objConnection As New OleDbConnection(ConnString)
+                Dim retval As Object
+                Dim cmd As New OleDbCommand(strSQL, objConnection)
+                For Each Wert As Object In Werte
+                    cmd.Parameters.AddWithValue("?", Wert)
+                Next
+                objConnection.Open()
+                retval = cmd.ExecuteScalar()
+                objConnection.Close()
+                Return retval
+            End Using
         Catch ex As Exception
             Return 0
         End Try

@@ -314,7 +314,7 @@ Partial Public Class frmMain
     Private Sub frmMain_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' LINESIZE is saved on every close attempt, including those cancelled below.
         SaveSetting(Application.ProductName, "INSTALL", "LINESIZE", cboLine.Text)
-        If blnEXIT = True Then
+        If blnEXIT = True Or e.CloseReason = CloseReason.WindowsShutDown Then
 
         ElseIf Me.WindowState = FormWindowState.Maximized Or Me.WindowState = FormWindowState.Normal Then
             e.Cancel = True

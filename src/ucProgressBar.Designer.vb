@@ -9,6 +9,12 @@ Partial Class ucProgressBar
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
+            If disposing Then
+                _borderPen.Dispose()
+                _valuePen.Dispose()
+                _valueBrush.Dispose()
+                _averagePen.Dispose()
+            End If
         Finally
             MyBase.Dispose(disposing)
         End Try

@@ -30,6 +30,7 @@ Public Class ucProgressBar
         End Get
         Set(ByVal value As Color)
             _colorBorder = value
+            _borderPen.Dispose()
             _borderPen = New Pen(value)
             Me.Invalidate()
         End Set
@@ -42,6 +43,8 @@ Public Class ucProgressBar
         End Get
         Set(ByVal value As Color)
             _colorValue = value
+            _valueBrush.Dispose()
+            _valuePen.Dispose()
             _valueBrush = New SolidBrush(value)
             _valuePen = New Pen(value)
             Me.Invalidate()
@@ -55,6 +58,7 @@ Public Class ucProgressBar
         End Get
         Set(ByVal value As Color)
             _colorAverageRectangle = value
+            _averagePen.Dispose()
             _averagePen = New Pen(value)
             Me.Invalidate()
         End Set
@@ -88,6 +92,7 @@ Public Class ucProgressBar
             Return _drawVertical
         End Get
         Set(ByVal value As Boolean)
+            If value = _drawVertical Then Exit Property
             _drawVertical = value
             If value Then
                 SetVertical()

@@ -33,6 +33,11 @@ Public Class BatterieTests
         Assert.Equal("3 sec", f.lblTime.Text)
         Assert.Equal("00:00:00:03", f.lblLaufzeit.Text)
         Assert.Equal("65%  |  Entladestrom:" & FormatOne(13500 / 11420) & " A", f.NotifyIcon1.Text)
+        ' Setting the direction the upright bar already has keeps its size.
+        Dim Groesse As Size = f.UcProgressBar1.Size
+        f.UcProgressBar1.drawVertical = True
+        Assert.Equal(Groesse, f.UcProgressBar1.Size)
+        Assert.True(Groesse.Height > Groesse.Width)
         ' Values edited in the WMI file are followed at the next tick.
         Setze("BatteryStatus", "DischargeRate", "22840")
         Tick(f)

@@ -44,6 +44,10 @@ Public Class BedienungTests
         f.MenuItem1.PerformClick()
         Assert.Equal(FormWindowState.Normal, f.WindowState)
         Assert.True(f.Visible)
+        ' A Windows shutdown or logoff is not held up by the tray.
+        Dim Abmelden As New FormClosingEventArgs(CloseReason.WindowsShutDown, False)
+        GetType(Form).GetMethod("OnFormClosing", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {Abmelden})
+        Assert.False(Abmelden.Cancel)
         f.mnuEXIT.PerformClick()
         Assert.True(f.IsDisposed)
     End Sub
