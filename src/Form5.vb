@@ -112,7 +112,7 @@ Public Class Form5
             'nix anzeigen, keine Aktion tätigen
         End Try
     End Sub
-    Private Sub DataGridView1_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
+    Private Sub DataGridView1_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
         Dim strFile As String
         Dim intRowIndex As Integer
         intRowIndex = DataGridView1.CurrentCellAddress.Y

@@ -16,7 +16,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Completes the current cycle's row (DBid, inserted by InitChart) with what this cycle measured.
     ''' </summary>
-    Private Sub Save_in_Registry_Charge()
+    Private Sub Save_in_DB_Charge()
         SessionKosten = GesEnrg / 1000 * PreisJeWatt
         Execute_SQL("UPDATE TabelleZyklen SET mAh=?, Wh=?, Sek=?, BattFuell=?, Kosten=? WHERE id=?", GesKap, GesEnrg / 1000, SessionTime, lblBatterieFüllStand.Tag, SessionKosten, DBid)
     End Sub
@@ -24,8 +24,8 @@ Partial Public Class frmMain
     ''' <summary>
     ''' A discharge cycle's row is completed the same way as a charge cycle's.
     ''' </summary>
-    Private Sub Save_in_Registry_DisCharge()
-        Save_in_Registry_Charge()
+    Private Sub Save_in_DB_DisCharge()
+        Save_in_DB_Charge()
     End Sub
 
     Private Sub Save_Chart()

@@ -14,7 +14,7 @@ Partial Class frmMain
         Me.lblNennWh = New System.Windows.Forms.Label()
         Me.Label27 = New System.Windows.Forms.Label()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
-        Me.lblTendez = New System.Windows.Forms.Label()
+        Me.lblTendenz = New System.Windows.Forms.Label()
         Me.UcProgressBar1 = New FenraTia.ucProgressBar()
         Me.lblTime = New System.Windows.Forms.Label()
         Me.lblTimeValue = New System.Windows.Forms.Label()
@@ -304,7 +304,7 @@ Partial Class frmMain
         '
         'GroupBox1
         '
-        Me.GroupBox1.Controls.Add(Me.lblTendez)
+        Me.GroupBox1.Controls.Add(Me.lblTendenz)
         Me.GroupBox1.Controls.Add(Me.UcProgressBar1)
         Me.GroupBox1.Controls.Add(Me.lblTime)
         Me.GroupBox1.Controls.Add(Me.lblTimeValue)
@@ -325,13 +325,13 @@ Partial Class frmMain
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "aktuelle Messwerte"
         '
-        'lblTendez
+        'lblTendenz
         '
-        Me.lblTendez.Location = New System.Drawing.Point(280, 130)
-        Me.lblTendez.Name = "lblTendez"
-        Me.lblTendez.Size = New System.Drawing.Size(115, 27)
-        Me.lblTendez.TabIndex = 28
-        Me.lblTendez.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblTendenz.Location = New System.Drawing.Point(280, 130)
+        Me.lblTendenz.Name = "lblTendenz"
+        Me.lblTendenz.Size = New System.Drawing.Size(115, 27)
+        Me.lblTendenz.TabIndex = 28
+        Me.lblTendenz.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'UcProgressBar1
         '

@@ -72,7 +72,7 @@ Partial Public Class frmMain
         Call Read_Grafikkarte_Infos()
         Call Read_RAM_Infos()
         Call Read_CPU_Infos()
-        Call Referesh_Betriebsdauer()
+        Call Refresh_Betriebsdauer()
 
         lblProgrammInfo.Text = "Hersteller: " & (Application.CompanyName.ToString) & vbNewLine & "Programm: " & Application.ProductName.ToString & vbNewLine & "Version: " & Application.ProductVersion.ToString
 
@@ -82,7 +82,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' While minimized, the window has no taskbar button and is reached only through the tray icon.
     ''' </summary>
-    Private Sub Form1_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SizeChanged
+    Private Sub frmMain_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SizeChanged
         If Me.WindowState = FormWindowState.Minimized Then
             ShowInTaskbar = False
         Else
@@ -125,26 +125,26 @@ Partial Public Class frmMain
                 CounterBatt += 1
                 SaveSetting(Application.ProductName, "INSTALL", "Batt", CounterBatt)
                 lblCounterBatt.Text = CounterBatt
-                Call Save_in_Registry_DisCharge()
+                Call Save_in_DB_DisCharge()
                 Call Save_Chart()
-                Call Berrechnung_Batterie_Trend()
+                Call Berechnung_Batterie_Trend()
             Else
                 ' On mains power, a level below 100 counts as charging time and 100 counts as pure
                 ' mains time.
                 If lblBatterieFüllStand.Tag < 100 Then
-                    Call Save_in_Registry_Charge()
+                    Call Save_in_DB_Charge()
                     CounterAC += 1
                     SaveSetting(Application.ProductName, "INSTALL", "AC", CounterAC)
                     lblCounterAC.Text = CounterAC
-                    lblTendez.Text = "Akku wird" & vbNewLine & "geladen"
+                    lblTendenz.Text = "Akku wird" & vbNewLine & "geladen"
                 Else
                     CounterNet += 1
                     SaveSetting(Application.ProductName, "INSTALL", "Net", CounterNet)
                     lblCounterNet.Text = CounterNet
-                    lblTendez.Text = "Akku ist" & vbNewLine & "Vollgeladen"
+                    lblTendenz.Text = "Akku ist" & vbNewLine & "Vollgeladen"
                 End If
             End If
-            Call Referesh_Betriebsdauer()
+            Call Refresh_Betriebsdauer()
         End If
 
         Call Get_Verbrauch()
@@ -186,11 +186,11 @@ Partial Public Class frmMain
         lblVoltageAkt.Tag = 0
         lblTime.Text = "0 sec."
         lblTime.Tag = 0
-        lblTendez.Text = ""
-        lblTendez.ForeColor = System.Drawing.Color.Blue
+        lblTendenz.Text = ""
+        lblTendenz.ForeColor = System.Drawing.Color.Blue
 
 
-        ToolTip1.SetToolTip(lblTendez, String.Empty)
+        ToolTip1.SetToolTip(lblTendenz, String.Empty)
         BallonTip = True
         Dim ColGridGround As System.Drawing.Color = lblColGrid.ForeColor
         Dim ColCharFont As System.Drawing.Color = lblColFont.ForeColor
@@ -330,7 +330,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Rates measured energy against the energy expected for the current share of the cycle.
     ''' </summary>
-    Private Sub Berrechnung_Batterie_Trend()
+    Private Sub Berechnung_Batterie_Trend()
         On Error Resume Next
         Dim Ergebnis As Integer
         Dim WhProzent As Double
@@ -342,28 +342,28 @@ Partial Public Class frmMain
         ' Ergebnis stays 0.
         Ergebnis = lblEnergie.Tag * 100 / WhProzent
         If Ergebnis > 100 Then Ergebnis = 100
-        ToolTip1.SetToolTip(lblTendez, "Soll Wh: " & FormatOne((WhProzent)) & vbNewLine & "Ist Wh:  " & FormatOne(lblEnergie.Tag) & vbNewLine & "----------------------------" & vbNewLine & "Akku erreicht wahrscheinlich " & Ergebnis & "%")
+        ToolTip1.SetToolTip(lblTendenz, "Soll Wh: " & FormatOne((WhProzent)) & vbNewLine & "Ist Wh:  " & FormatOne(lblEnergie.Tag) & vbNewLine & "----------------------------" & vbNewLine & "Akku erreicht wahrscheinlich " & Ergebnis & "%")
         Select Case Ergebnis
             ' Because of the cap at 100, this case is only reached up to 100, and Case Else is
             ' only reached by negative values.
             Case 90 To 1200
-                lblTendez.Text = "Akku Tendenz:" & vbNewLine & "Sehr Gut"
-                lblTendez.ForeColor = System.Drawing.Color.Green
+                lblTendenz.Text = "Akku Tendenz:" & vbNewLine & "Sehr Gut"
+                lblTendenz.ForeColor = System.Drawing.Color.Green
             Case 71 To 89
-                lblTendez.Text = "Akku Tendenz:" & vbNewLine & "Gut"
-                lblTendez.ForeColor = System.Drawing.Color.YellowGreen
+                lblTendenz.Text = "Akku Tendenz:" & vbNewLine & "Gut"
+                lblTendenz.ForeColor = System.Drawing.Color.YellowGreen
             Case 61 To 70
-                lblTendez.Text = "Akku Tendenz:" & vbNewLine & "Zufriedenstellend"
-                lblTendez.ForeColor = System.Drawing.Color.OrangeRed
+                lblTendenz.Text = "Akku Tendenz:" & vbNewLine & "Zufriedenstellend"
+                lblTendenz.ForeColor = System.Drawing.Color.OrangeRed
             Case 41 To 60
-                lblTendez.Text = "Akku Tendenz:" & vbNewLine & "Schlecht"
-                lblTendez.ForeColor = System.Drawing.Color.Red
+                lblTendenz.Text = "Akku Tendenz:" & vbNewLine & "Schlecht"
+                lblTendenz.ForeColor = System.Drawing.Color.Red
             Case 0 To 40
-                lblTendez.Text = "Akku Tendenz:" & vbNewLine & "Sehr Schlecht"
-                lblTendez.ForeColor = System.Drawing.Color.Red
+                lblTendenz.Text = "Akku Tendenz:" & vbNewLine & "Sehr Schlecht"
+                lblTendenz.ForeColor = System.Drawing.Color.Red
             Case Else
-                lblTendez.Text = "Akku Tendenz:" & vbNewLine & "auswechseln"
-                lblTendez.ForeColor = System.Drawing.Color.Red
+                lblTendenz.Text = "Akku Tendenz:" & vbNewLine & "auswechseln"
+                lblTendenz.ForeColor = System.Drawing.Color.Red
         End Select
     End Sub
 
@@ -413,7 +413,7 @@ Partial Public Class frmMain
         lblLaufzeit.Text = iLaufzeit.Days.ToString.PadLeft(2, "0"c) & ":" & iLaufzeit.Hours.ToString.PadLeft(2, "0"c) & ":" & iLaufzeit.Minutes.ToString.PadLeft(2, "0"c) & ":" & iLaufzeit.Seconds.ToString.PadLeft(2, "0"c)
     End Sub
 
-    Private Sub Referesh_Betriebsdauer()
+    Private Sub Refresh_Betriebsdauer()
         On Error Resume Next
         Dim iAC As Short
         Dim iBatt As Short
@@ -455,22 +455,22 @@ Partial Public Class frmMain
             ' new one.
             Timer1.Stop()
             GroupBox1.Text = "aktuelle Messwerte // Entladen"
-            Save_in_Registry_Charge()
+            Save_in_DB_Charge()
             Modus = "B"
             lblTimeValue.Text = "Entladezeit:"
             Call InitChart()
-            lblTendez.Text = "Akku-Tendenz:"
+            lblTendenz.Text = "Akku-Tendenz:"
             Timer1.Start()
         ElseIf Not Offline And Modus = "B" Then
             Timer1.Stop()
             GroupBox1.Text = "aktuelle Messwerte // Laden"
-            Call Save_in_Registry_DisCharge()
+            Call Save_in_DB_DisCharge()
             ' The chart must be saved before InitChart, which removes all series.
             Call Save_Chart()
             Modus = "N"
             lblTimeValue.Text = "Ladezeit:"
             Call InitChart()
-            lblTendez.Text = "Akku wird" & vbNewLine & "aufgeladen"
+            lblTendenz.Text = "Akku wird" & vbNewLine & "aufgeladen"
             Timer1.Start()
         End If
     End Sub

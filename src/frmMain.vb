@@ -229,7 +229,7 @@ Partial Public Class frmMain
     Friend WithEvents Label66 As System.Windows.Forms.Label
     Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
     Friend WithEvents UcProgressBar1 As FenraTia.ucProgressBar
-    Friend WithEvents lblTendez As System.Windows.Forms.Label
+    Friend WithEvents lblTendenz As System.Windows.Forms.Label
     Friend WithEvents btnNennDaten As System.Windows.Forms.Button
     Friend WithEvents chkBallon As System.Windows.Forms.CheckBox
     Friend WithEvents chkAutostart As System.Windows.Forms.CheckBox

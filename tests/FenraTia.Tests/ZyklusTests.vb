@@ -42,7 +42,7 @@ Public Class ZyklusTests
         ' The minute counter goes on, so the charging row is saved 59 ticks after the switch.
         Tick(f, 59)
         Gleich({59 * 2000 / 3600, 59 * 22840 / 3600 / 1000, 59, 65, 59 * 22840 / 3600 / 1000 * 0.022}, Zeile(idN))
-        Assert.Equal("Akku wird" & vbNewLine & "geladen", f.lblTendez.Text)
+        Assert.Equal("Akku wird" & vbNewLine & "geladen", f.lblTendenz.Text)
     End Sub
 
     <Fact>
