@@ -19,13 +19,13 @@ Public Class Form5
             DataGridView1.Columns.Clear()
             DataGridView1.DataSource = Nothing
             DataGridView1.Rows.Clear()
-            Dim oleImageColumn As New DataGridViewImageColumn
-            oleImageColumn.HeaderText = "Icon"
-            oleImageColumn.Name = "ImgCol"
+            Dim ImgColumn As New DataGridViewImageColumn
+            ImgColumn.HeaderText = "Icon"
+            ImgColumn.Name = "ImgCol"
             ' The image column is added before binding, so it stays at index 0 and the bound
             ' fields shift by one: id 1, BattID 2, Wh 5, Kosten 10, Modus 11. The indices below
             ' and in Format_Grid depend on this and on the SELECT column order.
-            DataGridView1.Columns.Add(oleImageColumn)
+            DataGridView1.Columns.Add(ImgColumn)
             oleConnektion.Open()
             oleDataAdapter.Fill(oleDataset, "Artikel")
             oleConnektion.Close()
@@ -56,8 +56,6 @@ Public Class Form5
         Dim i As Integer
         Dim intMode As Byte
         Dim strFile As String
-        i = 0 'zeilenindex
-        intMode = 0
         For i = 0 To DataGridView1.Rows.Count - 1
             'Zahlenformat
             DataGridView1.Rows.Item(i).Cells(5).Value = FormatOne(DataGridView1.Rows.Item(i).Cells(5).Value)
@@ -65,12 +63,12 @@ Public Class Form5
             If DataGridView1.Rows.Item(i).Cells(11).Value = "B" Then
                 intMode = 0
                 'Batteriebetrieb
-                Dim intWert As Double
-                intWert = DataGridView1.Rows.Item(i).Cells(10).Value
+                Dim Kosten As Double
+                Kosten = DataGridView1.Rows.Item(i).Cells(10).Value
                 ' Battery-mode cost is always shown as negative; values that are already negative
                 ' stay as they are.
-                If intWert > 0 Then intWert = intWert * -1
-                DataGridView1.Rows.Item(i).Cells(10).Value = FormatTwo(intWert)
+                If Kosten > 0 Then Kosten = Kosten * -1
+                DataGridView1.Rows.Item(i).Cells(10).Value = FormatTwo(Kosten)
             Else
                 intMode = 1
                 'Laden: Batterieüberwachung ausgeschaltet
@@ -82,7 +80,6 @@ Public Class Form5
             ' 3 and id 41 give Charts\3\41.albatt.
             If File.Exists(strFile) Then
                 Dim n As Byte
-                n = 0
                 For n = 0 To DataGridView1.Columns.Count - 1
                     ' Blue text marks a row with a chart; the double-click handler tests this
                     ' colour instead of checking the file again.
@@ -120,10 +117,10 @@ Public Class Form5
         strFile = Application.StartupPath & "\Charts\" & DataGridView1.Rows(intRowIndex).Cells(2).Value & "\" & DataGridView1.Rows(intRowIndex).Cells(1).Value & ".albatt"
         If DataGridView1.Rows(intRowIndex).Cells(1).Style.ForeColor = Color.Blue Then
             'Anzeige aufrufen
-            Dim f5 As New Form3
+            Dim f3 As New Form3
             ' Passes the id kept in Tag by CurrentCellChanged, not the id of e.RowIndex.
-            f5.Show_details(Me.DataGridView1.Tag, strFile)
-            f5.Show()
+            f3.Show_details(Me.DataGridView1.Tag, strFile)
+            f3.Show()
         End If
     End Sub
     Private Sub ToolStripComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ToolStripComboBox1.SelectedIndexChanged

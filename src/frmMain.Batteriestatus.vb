@@ -12,16 +12,13 @@ Partial Public Class frmMain
         On Error Resume Next
         GetSystemPowerStatus(SysPower)
 
-        Dim TMPval As Integer
-        TMPval = SysPower.BatteryLifePercent
-
         ' Status 0 is battery mode, 1 is AC power and 2 only clears Offline. Any other value
         ' leaves Offline, the labels and the icon as they were.
         If SysPower.ACLineStatus = 0 Then
             Offline = True
             lblBatterystatus.Text = "Batteriebetrieb"
             ' Values above 80 fall to Case Else, including anything over 100.
-            Select Case TMPval
+            Select Case SysPower.BatteryLifePercent
                 Case 0 To 5
                     picBattery.Image = imgl48.Images(1)
                     ColProgress = Color.Red
@@ -52,7 +49,7 @@ Partial Public Class frmMain
                 If chkBallon.Checked Then
                     ' At or below the chosen level the warning repeats on every call, not just
                     ' once when the level is crossed.
-                    If TMPval <= numWarn.Value Then
+                    If SysPower.BatteryLifePercent <= numWarn.Value Then
                         NotifyIcon1.BalloonTipIcon = ToolTipIcon.Warning
                         NotifyIcon1.BalloonTipTitle = "ACHTUNG"
                         NotifyIcon1.BalloonTipText = "Niederiger Batteriestand!" & vbNewLine & vbNewLine & "Brauchen Sie einen neuen Akku?" & vbNewLine & "Dann schauen Sie bitte unter:" & vbNewLine & vbNewLine & "www.shop.example"

@@ -5,7 +5,7 @@ Partial Public Class frmMain
 
     Private Sub frmMain_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         On Error Resume Next
-        Dim vbInt As Integer
+        Dim BattFuell As Integer
 
         ' Any failing step in this handler, such as a setting that does not convert, is skipped
         ' and the next line runs.
@@ -14,7 +14,7 @@ Partial Public Class frmMain
         End If
         ' Fill level stored under BATTFUELL, 0 if absent; it is compared with the current level
         ' further down to count cycles.
-        vbInt = GetSetting(Application.ProductName, "INSTALL", "BATTFUELL", "0")
+        BattFuell = GetSetting(Application.ProductName, "INSTALL", "BATTFUELL", "0")
         ' This is saved only after the check above, so this start still uses the previously stored
         ' value.
         SaveSetting(Application.ProductName, "INSTALL", "WindowState", "1")
@@ -60,11 +60,11 @@ Partial Public Class frmMain
         ' A cycle is counted only when the battery now stands above both the stored level and 90%.
         ' For example, stored 20 and now 95 gives a gain of 75, which counts both Zyklus and
         ' VollZyklus; stored 70 and now 95 gives 25, which counts neither.
-        If lblBatterieFüllStand.Tag > vbInt Then
+        If lblBatterieFüllStand.Tag > BattFuell Then
             If lblBatterieFüllStand.Tag > 90 Then
-                vbInt = Int(lblBatterieFüllStand.Tag) - vbInt
-                If vbInt > 25 Then Execute_SQL("Update TabelleCYCLE SET Zyklus=Zyklus+1")
-                If vbInt > 70 Then Execute_SQL("Update TabelleCYCLE SET VollZyklus=VollZyklus+1")
+                BattFuell = Int(lblBatterieFüllStand.Tag) - BattFuell
+                If BattFuell > 25 Then Execute_SQL("Update TabelleCYCLE SET Zyklus=Zyklus+1")
+                If BattFuell > 70 Then Execute_SQL("Update TabelleCYCLE SET VollZyklus=VollZyklus+1")
             End If
         End If
         Call InitChart()
@@ -162,7 +162,7 @@ Partial Public Class frmMain
     Private Sub InitChart()
         On Error Resume Next
         Dim s As ChartDataSeries
-        Dim x As C1.Win.C1Chart.Axis
+        Dim AchseY2 As C1.Win.C1Chart.Axis
         Dim sql As String
 
         StartBattFUELL = lblBatterieFüllStand.Tag
@@ -192,8 +192,8 @@ Partial Public Class frmMain
 
         ToolTip1.SetToolTip(lblTendenz, String.Empty)
         BallonTip = True
-        Dim ColGridGround As System.Drawing.Color = lblColGrid.ForeColor
-        Dim ColCharFont As System.Drawing.Color = lblColFont.ForeColor
+        Dim ColGrid As System.Drawing.Color = lblColGrid.ForeColor
+        Dim ColChartFont As System.Drawing.Color = lblColFont.ForeColor
 
 
         Dim colorU As System.Drawing.Color = lblColorVolt.BackColor
@@ -213,12 +213,12 @@ Partial Public Class frmMain
         End With
         With C1Chart1.ChartArea.PlotArea
             .BackColor = panBG.BackColor
-            .ForeColor = ColCharFont
+            .ForeColor = ColChartFont
             .Boxed = False
         End With
         ' Style X-Achse
         With C1Chart1.ChartArea.AxisX
-            .ForeColor = ColCharFont
+            .ForeColor = ColChartFont
             .Text = "Zeit (Sekunden)"
             .TickMajor = 0
             .TickMinor = 0
@@ -232,18 +232,18 @@ Partial Public Class frmMain
             .AutoMinor = True
             .Thickness = 1
             .GridMajor.AutoSpace = True
-            .GridMajor.Color = ColGridGround    'Gitter an
+            .GridMajor.Color = ColGrid    'Gitter an
             .GridMajor.Pattern = C1.Win.C1Chart.LinePatternEnum.Dash
             .GridMajor.Visible = True
             .GridMinor.AutoSpace = True
-            .GridMinor.Color = ColGridGround
+            .GridMinor.Color = ColGrid
             .GridMinor.Pattern = C1.Win.C1Chart.LinePatternEnum.Dash
             .GridMinor.Visible = True
         End With
 
         ' Style Y-Achse
         With C1Chart1.ChartArea.AxisY
-            .ForeColor = ColCharFont
+            .ForeColor = ColChartFont
             .Text = "Akkuspannung (milli Volt)"
             .Min = 0
             ' The scale is fixed at 130% of the nominal voltage only when one above 1000 mV is
@@ -257,11 +257,11 @@ Partial Public Class frmMain
             .Thickness = 1
             .AnnoFormat = C1.Win.C1Chart.FormatEnum.General
             .GridMajor.AutoSpace = True
-            .GridMajor.Color = ColGridGround
+            .GridMajor.Color = ColGrid
             .GridMajor.Pattern = C1.Win.C1Chart.LinePatternEnum.Dash
             .GridMajor.Visible = True
             .GridMinor.AutoSpace = True
-            .GridMinor.Color = ColGridGround
+            .GridMinor.Color = ColGrid
             .GridMinor.Pattern = C1.Win.C1Chart.LinePatternEnum.Dash
             .GridMinor.Visible = True
         End With
@@ -279,26 +279,26 @@ Partial Public Class frmMain
         s.LineStyle.Color = colorU
         s.LineStyle.Thickness = cboLine.Text
         arrU = s.PointData
-        x = C1Chart1.ChartArea.AxisY2
-        x.Min = 0
+        AchseY2 = C1Chart1.ChartArea.AxisY2
+        AchseY2.Min = 0
         ' The current axis is fixed at 0 to 10 A, so larger currents run past the top.
-        x.Max = 10
-        x.Text = "Strom in A"
-        x.TickMajor = 0
-        x.TickMinor = 0
-        x.AutoMax = False
-        x.AutoMin = False
-        x.AutoMajor = True
-        x.AutoMinor = True
-        x.AnnoFormat = C1.Win.C1Chart.FormatEnum.General
-        x.ForeColor = ColCharFont
+        AchseY2.Max = 10
+        AchseY2.Text = "Strom in A"
+        AchseY2.TickMajor = 0
+        AchseY2.TickMinor = 0
+        AchseY2.AutoMax = False
+        AchseY2.AutoMin = False
+        AchseY2.AutoMajor = True
+        AchseY2.AutoMinor = True
+        AchseY2.AnnoFormat = C1.Win.C1Chart.FormatEnum.General
+        AchseY2.ForeColor = ColChartFont
         C1Chart1.ChartGroups(1).ChartData.SeriesList.RemoveAll()
         s = C1Chart1.ChartGroups(1).ChartData.SeriesList.AddNewSeries()
         s.SymbolStyle.Shape = C1.Win.C1Chart.SymbolShapeEnum.None
         s.LineStyle.Color = colorA
         s.LineStyle.Thickness = cboLine.Text
         s.LegendEntry = True
-        s.Label = x.Text
+        s.Label = AchseY2.Text
         arrC = s.PointData
         If Offline Then
             ' Single quotes in the battery ID are doubled so they stay inside the SQL string
@@ -316,13 +316,11 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub Refresh_Chart()
-        Dim atact As Single
-        atact = Voltage
         lblVoltageAkt.Text = Voltage & " mV"
         ' Both arrays grow together, so voltage and current points at the same index belong to the
         ' same tick.
         arrU.Length += 1
-        arrU(arrU.Length - 1) = New PointF(arrU.Length - 1, atact)
+        arrU(arrU.Length - 1) = New PointF(arrU.Length - 1, Voltage)
         arrC.Length += 1
         arrC(arrC.Length - 1) = New PointF(arrC.Length - 1, FormatOne(Strom))
     End Sub

@@ -16,12 +16,10 @@ Partial Public Class frmMain
         'sending current out to your system.
         On Error Resume Next
         Dim oEnumerator As Object, oItem As Object, ChargeRate, DischargeRate As Double
-        Dim strServer As String
-        strServer = lblPCName.Text
         ' lblPCName must already be filled by Load_MainInfos_PC, since its text forms the WMI host
         ' path. With On Error Resume Next a failed query is skipped and the labels keep their
         ' previous values.
-        Dim WMIService As Object = GetObject("winmgmts:\\" & strServer & "\root\wmi")
+        Dim WMIService As Object = GetObject("winmgmts:\\" & lblPCName.Text & "\root\wmi")
         ' The Voltage > 0 filter keeps the later rate / Voltage divisions from running with a zero
         ' divisor.
         oEnumerator = WMIService.ExecQuery("Select PowerOnline, Discharging, Charging, RemainingCapacity, DischargeRate, ChargeRate, Voltage From BatteryStatus Where Voltage > 0")
@@ -50,19 +48,17 @@ Partial Public Class frmMain
                         SaveSetting(Application.ProductName, "INSTALL", "OFFLINE", Offline)
                         Modus = "N"
                     End If
-                    Dim Richtung As String = Strom * 1000
-
-                    ' Richtung holds the current in mA, and adding a three-thousand-six-hundredth
+                    ' Strom * 1000 is the current in mA, and adding a three-thousand-six-hundredth
                     ' of it counts each call as one second, giving mAh. For example 1.25 A becomes
                     ' 1250, which adds about 0.347 mAh.
-                    GesKap = GesKap + Richtung / 3600
+                    GesKap = GesKap + Strom * 1000 / 3600
                     lblKapazität.Text = FormatOne(GesKap) & " mAh"
                     ' mWh divided by mAh gives volts. For example 10 mWh over 0.833 mAh is about
                     ' 12 V. While GesKap is still 0, Double division yields infinity or NaN
                     ' instead of raising an error.
-                    Dim sDurchschnittVolt As Double = (GesEnrg / GesKap)
-                    lblDurchschnittVolt.Tag = sDurchschnittVolt
-                    lblDurchschnittVolt.Text = FormatOne(sDurchschnittVolt) & " V"
+                    Dim DurchschnittVolt As Double = GesEnrg / GesKap
+                    lblDurchschnittVolt.Tag = DurchschnittVolt
+                    lblDurchschnittVolt.Text = FormatOne(DurchschnittVolt) & " V"
                 End If
             ElseIf oItem.Discharging = True Then
                 DischargeRate = oItem.DischargeRate
@@ -79,15 +75,13 @@ Partial Public Class frmMain
                     SaveSetting(Application.ProductName, "INSTALL", "OFFLINE", Offline)
                     Modus = "B"
                 End If
-                Dim Richtung As String = Strom * 1000
-
-                GesKap = GesKap + Richtung / 3600
+                GesKap = GesKap + Strom * 1000 / 3600
                 lblKapazität.Text = FormatOne(GesKap) & " mAh"
                 ' lblKapazität.Tag is only written in the discharging branch.
                 lblKapazität.Tag = GesKap
-                Dim sDurchschnittVolt As Double = (GesEnrg / GesKap)
-                lblDurchschnittVolt.Tag = sDurchschnittVolt
-                lblDurchschnittVolt.Text = FormatOne(sDurchschnittVolt) & " V"
+                Dim DurchschnittVolt As Double = GesEnrg / GesKap
+                lblDurchschnittVolt.Tag = DurchschnittVolt
+                lblDurchschnittVolt.Text = FormatOne(DurchschnittVolt) & " V"
             Else
                 lblModus.Text = "  |  Netzbetrieb:"
                 If ModusCounter = 5 Then
@@ -233,9 +227,7 @@ Partial Public Class frmMain
         Dim Daten As String
         Dim oEnumerator, oItem As Object
 
-        Dim strServer As String
-        strServer = lblPCName.Text
-        Dim WMIService As Object = GetObject("winmgmts:\\" & strServer & "\root\CIMV2")
+        Dim WMIService As Object = GetObject("winmgmts:\\" & lblPCName.Text & "\root\CIMV2")
 
         oEnumerator = WMIService.ExecQuery("Select  Caption,Manufacturer,Name, SMBIOSBIOSVersion  From Win32_BIOS")
 
@@ -254,9 +246,7 @@ Partial Public Class frmMain
         On Error Resume Next
         Dim Daten As String
         Dim oEnumerator, oItem As Object
-        Dim strServer As String
-        strServer = lblPCName.Text
-        Dim WMIService As Object = GetObject("winmgmts:\\" & strServer & "\root\CIMV2")
+        Dim WMIService As Object = GetObject("winmgmts:\\" & lblPCName.Text & "\root\CIMV2")
 
         oEnumerator = WMIService.ExecQuery("Select  Name,AdapterRAM, VideoModeDescription, VideoProcessor  FROM Win32_VideoController")
 
@@ -274,9 +264,7 @@ Partial Public Class frmMain
         On Error Resume Next
         Dim Daten As String = ""
         Dim oEnumerator, oItem As Object
-        Dim strServer As String
-        strServer = lblPCName.Text
-        Dim WMIService As Object = GetObject("winmgmts:\\" & strServer & "\root\CIMV2")
+        Dim WMIService As Object = GetObject("winmgmts:\\" & lblPCName.Text & "\root\CIMV2")
 
         oEnumerator = WMIService.ExecQuery("Select Name, DeviceLocator, Capacity, Manufacturer, Model, Speed  FROM Win32_PhysicalMemory")
 
@@ -295,9 +283,7 @@ Partial Public Class frmMain
         On Error Resume Next
         Dim Daten As String = ""
         Dim oEnumerator, oItem As Object
-        Dim strServer As String
-        strServer = lblPCName.Text
-        Dim WMIService As Object = GetObject("winmgmts:\\" & strServer & "\root\CIMV2")
+        Dim WMIService As Object = GetObject("winmgmts:\\" & lblPCName.Text & "\root\CIMV2")
 
         oEnumerator = WMIService.ExecQuery("Select Name,CurrentClockSpeed,Manufacturer,DeviceID,L2CacheSize FROM Win32_Processor")
 
