@@ -136,7 +136,7 @@ Partial Public Class frmMain
         ' 25, shown as "25%" in the icon tooltip.
         ZyklusProzent = (StartBattFUELL - lblBatterieFüllStand.Tag)
 
-        ToolTip1.SetToolTip(picBattery, Int(ZyklusProzent) & "%")
+        ToolTip1.SetToolTip(picBattery, ZyklusProzent & "%")
     End Sub
 
 

@@ -74,7 +74,7 @@ Partial Public Class frmMain
         Call Read_CPU_Infos()
         Call Refresh_Betriebsdauer()
 
-        lblProgrammInfo.Text = "Hersteller: " & (Application.CompanyName.ToString) & vbNewLine & "Programm: " & Application.ProductName.ToString & vbNewLine & "Version: " & Application.ProductVersion.ToString
+        lblProgrammInfo.Text = "Hersteller: " & Application.CompanyName & vbNewLine & "Programm: " & Application.ProductName & vbNewLine & "Version: " & Application.ProductVersion
 
         Me.Cursor = Cursors.Default
     End Sub
@@ -172,7 +172,7 @@ Partial Public Class frmMain
         SessionKosten = 0
         StromDurchschnitt = 0
         ' A setting of 22 gives 0.022.
-        PreisJeWatt = decimal.One * numCent.Value / 1000
+        PreisJeWatt = numCent.Value / 1000
         ColProgress = System.Drawing.Color.SteelBlue
         lblEnergie.Text = "N/A"
         lblEnergie.Tag = 0
@@ -340,7 +340,7 @@ Partial Public Class frmMain
         ' Ergebnis stays 0.
         Ergebnis = lblEnergie.Tag * 100 / WhProzent
         If Ergebnis > 100 Then Ergebnis = 100
-        ToolTip1.SetToolTip(lblTendenz, "Soll Wh: " & FormatOne((WhProzent)) & vbNewLine & "Ist Wh:  " & FormatOne(lblEnergie.Tag) & vbNewLine & "----------------------------" & vbNewLine & "Akku erreicht wahrscheinlich " & Ergebnis & "%")
+        ToolTip1.SetToolTip(lblTendenz, "Soll Wh: " & FormatOne(WhProzent) & vbNewLine & "Ist Wh:  " & FormatOne(lblEnergie.Tag) & vbNewLine & "----------------------------" & vbNewLine & "Akku erreicht wahrscheinlich " & Ergebnis & "%")
         Select Case Ergebnis
             ' Because of the cap at 100, this case is only reached up to 100, and Case Else is
             ' only reached by negative values.

@@ -153,16 +153,16 @@ Partial Public Class frmMain
             lblBatt_Hersteller.Text = mo("Manufacturer").ToString
             NennMilliV = CLng(mo("DesignVoltage").ToString)
             lblBattNennU.Tag = NennMilliV
-            lblBattNennU.Text = CStr(NennMilliV / 1000) & " Volt"
+            lblBattNennU.Text = NennMilliV / 1000 & " Volt"
 
             NennWs = CLng(mo("DesignCapacity").ToString)
             ' DesignCapacity in mWh divided by DesignVoltage in mV, times 1000, gives mAh. For
             ' example 48000 mWh / 11100 mV gives 4324 mAh, shown as about 48 Wh.
             NennMAH = CLng(NennWs / NennMilliV * 1000)
-            lblBattNennC.Text = CStr(NennMAH) & " mAh"
+            lblBattNennC.Text = NennMAH & " mAh"
 
             lblNennWh.Tag = FormatOne(NennMAH / 1000 * (NennMilliV / 1000))
-            lblNennWh.Text = CStr(lblNennWh.Tag & " Wh")
+            lblNennWh.Text = lblNennWh.Tag & " Wh"
         Next
 
         mc.Dispose()
@@ -174,15 +174,15 @@ Partial Public Class frmMain
             If NennMilliV = 0 Then
                 NennMilliV = CLng(GetSetting(Application.ProductName, "INSTALL", "NennMilliV", "0"))
                 lblBattNennU.Tag = NennMilliV
-                lblBattNennU.Text = CStr(NennMilliV / 1000) & " Volt"
+                lblBattNennU.Text = NennMilliV / 1000 & " Volt"
             End If
             If NennWs = 0 Then
                 NennWs = CLng(GetSetting(Application.ProductName, "INSTALL", "NennWs", "0"))
                 NennMAH = CLng(NennWs / NennMilliV * 1000)
-                lblBattNennC.Text = CStr(NennMAH) & " mAh"
+                lblBattNennC.Text = NennMAH & " mAh"
 
                 lblNennWh.Tag = FormatOne(NennMAH / 1000 * (NennMilliV / 1000))
-                lblNennWh.Text = CStr(lblNennWh.Tag & " Wh")
+                lblNennWh.Text = lblNennWh.Tag & " Wh"
             End If
             btnNennDaten.Visible = True
         Else
@@ -211,13 +211,13 @@ Partial Public Class frmMain
             btnNennDaten.Visible = True
             NennMilliV = CLng(GetSetting(Application.ProductName, "INSTALL", "NennMilliV", "0"))
             lblBattNennU.Tag = NennMilliV
-            lblBattNennU.Text = CStr(NennMilliV / 1000) & " Volt"
+            lblBattNennU.Text = NennMilliV / 1000 & " Volt"
             NennWs = CLng(GetSetting(Application.ProductName, "INSTALL", "NennWs", "0"))
             NennMAH = CLng(NennWs / NennMilliV * 1000)
-            lblBattNennC.Text = CStr(NennMAH) & " mAh"
+            lblBattNennC.Text = NennMAH & " mAh"
 
             lblNennWh.Tag = FormatOne(NennMAH / 1000 * (NennMilliV / 1000))
-            lblNennWh.Text = CStr(lblNennWh.Tag & " Wh")
+            lblNennWh.Text = lblNennWh.Tag & " Wh"
         End If
 
     End Sub
