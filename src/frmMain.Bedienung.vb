@@ -1,13 +1,5 @@
-Imports System.Threading
-Imports System.Management
-
-
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
-
-#Region "Component Designer erstellt"
-
-#End Region
 
     Private Function Show_ErrMsg() As String
         Return "Es wurde keine Batterie gefunden." & vbNewLine & vbNewLine & "Ohne Batterie kann das Programm keine Messwerte ermitteln."

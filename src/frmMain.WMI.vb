@@ -1,4 +1,3 @@
-Imports C1.Win.C1Chart
 Imports System.Management
 
 Partial Public Class frmMain

@@ -1,6 +1,3 @@
-Imports System.Threading
-Imports System.Management
-
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
