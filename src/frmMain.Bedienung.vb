@@ -82,13 +82,13 @@ Partial Public Class frmMain
     Private Sub btnNennDaten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNennDaten.Click
         Dim strVolt As String = InputBox("Nennspannung des Akkus in Millivolt (mV):", "Nenndaten", NennMilliV)
         If strVolt = "" Then Exit Sub
-        Dim strEnergie As String = InputBox("Nennenergie des Akkus in Milliwattstunden (mWh):", "Nenndaten", NennWs)
+        Dim strEnergie As String = InputBox("Nennenergie des Akkus in Milliwattstunden (mWh):", "Nenndaten", NennMilliWh)
         If strEnergie = "" Then Exit Sub
         SaveSetting(Application.ProductName, "INSTALL", "NennMilliV", strVolt)
         SaveSetting(Application.ProductName, "INSTALL", "NennWs", strEnergie)
         ' Load_MainInfos_PC reads the saved values only where the fields are 0.
         NennMilliV = 0
-        NennWs = 0
+        NennMilliWh = 0
         Load_MainInfos_PC()
     End Sub
 

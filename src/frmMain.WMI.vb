@@ -154,10 +154,10 @@ Partial Public Class frmMain
             lblBattNennU.Tag = NennMilliV
             lblBattNennU.Text = NennMilliV / 1000 & " Volt"
 
-            NennWs = CLng(mo("DesignCapacity").ToString)
+            NennMilliWh = CLng(mo("DesignCapacity").ToString)
             ' DesignCapacity in mWh divided by DesignVoltage in mV, times 1000, gives mAh. For
             ' example 48000 mWh / 11100 mV gives 4324 mAh, shown as about 48 Wh.
-            NennMAH = CLng(NennWs / NennMilliV * 1000)
+            NennMAH = CLng(NennMilliWh / NennMilliV * 1000)
             lblBattNennC.Text = NennMAH & " mAh"
 
             lblNennWh.Tag = FormatOne(NennMAH / 1000 * (NennMilliV / 1000))
@@ -169,15 +169,15 @@ Partial Public Class frmMain
         ' When WMI reports no rated voltage or capacity, the stored settings are used and
         ' btnNennDaten is shown. Voltage is restored first because the mAh calculation divides by
         ' it.
-        If NennMilliV = 0 Or NennWs = 0 Then
+        If NennMilliV = 0 Or NennMilliWh = 0 Then
             If NennMilliV = 0 Then
                 NennMilliV = CLng(GetSetting(Application.ProductName, "INSTALL", "NennMilliV", "0"))
                 lblBattNennU.Tag = NennMilliV
                 lblBattNennU.Text = NennMilliV / 1000 & " Volt"
             End If
-            If NennWs = 0 Then
-                NennWs = CLng(GetSetting(Application.ProductName, "INSTALL", "NennWs", "0"))
-                NennMAH = CLng(NennWs / NennMilliV * 1000)
+            If NennMilliWh = 0 Then
+                NennMilliWh = CLng(GetSetting(Application.ProductName, "INSTALL", "NennWs", "0"))
+                NennMAH = CLng(NennMilliWh / NennMilliV * 1000)
                 lblBattNennC.Text = NennMAH & " mAh"
 
                 lblNennWh.Tag = FormatOne(NennMAH / 1000 * (NennMilliV / 1000))
@@ -211,8 +211,8 @@ Partial Public Class frmMain
             NennMilliV = CLng(GetSetting(Application.ProductName, "INSTALL", "NennMilliV", "0"))
             lblBattNennU.Tag = NennMilliV
             lblBattNennU.Text = NennMilliV / 1000 & " Volt"
-            NennWs = CLng(GetSetting(Application.ProductName, "INSTALL", "NennWs", "0"))
-            NennMAH = CLng(NennWs / NennMilliV * 1000)
+            NennMilliWh = CLng(GetSetting(Application.ProductName, "INSTALL", "NennWs", "0"))
+            NennMAH = CLng(NennMilliWh / NennMilliV * 1000)
             lblBattNennC.Text = NennMAH & " mAh"
 
             lblNennWh.Tag = FormatOne(NennMAH / 1000 * (NennMilliV / 1000))

@@ -29,7 +29,7 @@ Partial Public Class frmMain
     ''' ZyklusProzent and StartBattFUELL.
     ''' </summary>
     Dim ModusCounter As Int16 = 0
-    Dim NennWs As Int64 = 0
+    Dim NennMilliWh As Int64 = 0
     Dim NennMilliV As Int64 = 0
     Dim NennMAH As Int64 = 0
     Dim Voltage As Int64 = 0
