@@ -97,10 +97,9 @@ Partial Public Class frmMain
         '##################################################################################################
         On Error Resume Next
         Dim proz As String, ResTime As String
-        Const strWMI = "Win32_Battery"
 
         Dim objWMIService As System.Management.ManagementClass
-        objWMIService = New System.Management.ManagementClass(strWMI)
+        objWMIService = New System.Management.ManagementClass("Win32_Battery")
         Dim objItems As System.Management.ManagementObjectCollection
         objItems = objWMIService.GetInstances
         ' Only the last battery instance's values survive the loop. With no Win32_Battery

@@ -25,8 +25,7 @@ Partial Public Class frmMain
 
         ' Cycle rows with no logged charge are dropped before InitChart inserts this start's new
         ' row, which begins with no mAh, so the new row is not removed.
-        Dim SQLStr As String = "DELETE * FROM TabelleZyklen WHERE mAh=0"
-        Execute_SQL(SQLStr)
+        Execute_SQL("DELETE * FROM TabelleZyklen WHERE mAh=0")
         CounterAC = GetSetting(Application.ProductName, "INSTALL", "AC", "0")
         CounterNet = GetSetting(Application.ProductName, "INSTALL", "Net", "0")
         CounterBatt = GetSetting(Application.ProductName, "INSTALL", "Batt", "0")

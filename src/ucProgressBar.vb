@@ -209,8 +209,7 @@ Public Class ucProgressBar
     Private Function GetBorderRectangle() As Rectangle
         ' DrawRectangle covers Width + 1 pixels, so subtracting 1 keeps the right and bottom edges
         ' inside the control.
-        Dim rctBorder As New Rectangle With {.X = 0, .Y = 0, .Width = Me.Width - 1, .Height = Me.Height - 1}
-        Return rctBorder
+        Return New Rectangle With {.X = 0, .Y = 0, .Width = Me.Width - 1, .Height = Me.Height - 1}
     End Function
     Private Function GetRelativeValue(ByVal value As Single) As Single
         ' Converts the reading to a percentage of the maximum, then to pixels along the bar's
